@@ -77,22 +77,22 @@ Partial Class Form1
         Me.Text = "Игра 15"
     End Sub
 
-    Friend WithEvents btn1 As System.Windows.Forms.Button
-    Friend WithEvents btn2 As System.Windows.Forms.Button
-    Friend WithEvents btn3 As System.Windows.Forms.Button
-    Friend WithEvents btn4 As System.Windows.Forms.Button
-    Friend WithEvents btn5 As System.Windows.Forms.Button
-    Friend WithEvents btn6 As System.Windows.Forms.Button
-    Friend WithEvents btn7 As System.Windows.Forms.Button
-    Friend WithEvents btn8 As System.Windows.Forms.Button
-    Friend WithEvents btn9 As System.Windows.Forms.Button
-    Friend WithEvents btn10 As System.Windows.Forms.Button
-    Friend WithEvents btn11 As System.Windows.Forms.Button
-    Friend WithEvents btn12 As System.Windows.Forms.Button
-    Friend WithEvents btn13 As System.Windows.Forms.Button
-    Friend WithEvents btn14 As System.Windows.Forms.Button
-    Friend WithEvents btn15 As System.Windows.Forms.Button
-    Friend WithEvents btn16 As System.Windows.Forms.Button
-    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
-    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents btn1 As Button
+    Friend WithEvents btn2 As Button
+    Friend WithEvents btn3 As Button
+    Friend WithEvents btn4 As Button
+    Friend WithEvents btn5 As Button
+    Friend WithEvents btn6 As Button
+    Friend WithEvents btn7 As Button
+    Friend WithEvents btn8 As Button
+    Friend WithEvents btn9 As Button
+    Friend WithEvents btn10 As Button
+    Friend WithEvents btn11 As Button
+    Friend WithEvents btn12 As Button
+    Friend WithEvents btn13 As Button
+    Friend WithEvents btn14 As Button
+    Friend WithEvents btn15 As Button
+    Friend WithEvents btn16 As Button
+    Friend WithEvents StatusStrip1 As StatusStrip
+    Friend WithEvents ToolStripStatusLabel1 As ToolStripStatusLabel
 End Class

@@ -35,6 +35,13 @@ Module Module1
                 c += 1
             End If
         End While
+        ' Only an even number of inversions can be put in order; if odd, swap the first two.
+        For i = 1 To 14
+            For c = i + 1 To 15
+                If num(i) > num(c) Then b = Not b
+            Next
+        Next
+        If b Then r = num(1) : num(1) = num(2) : num(2) = r
         Form1.btn1.Text = num(1)
         Form1.btn2.Text = num(2)
         Form1.btn3.Text = num(3)

@@ -40,6 +40,13 @@ Module Tests
         f.btn16.Text = "15"
         Click(f.btn16)
         Expect("the move that orders 1-15 shows the message", dialog = "Игра 15")
+        Dim odd = 0
+        For n = 1 To 20
+            Game15.RandomBTN()
+            Dim v = tiles.Take(15).Select(Function(b) Val(b.Text)).ToList()
+            odd += v.Select(Function(x, i) v.Skip(i).Count(Function(y) y < x)).Sum() Mod 2
+        Next
+        Expect("start deals only solvable orders", odd = 0)
 
         Console.WriteLine(passed & " passed, " & failed & " failed")
         Return If(failed = 0, 0, 1)
