@@ -11,8 +11,8 @@ Module Module1
     Function RandomBTN() As Integer
         Dim num(15) As Integer
         Dim b As Boolean = False
-        Dim i As New Integer
-        Dim r As New Integer
+        Dim i As Integer
+        Dim r As Integer
         Dim c As Integer = 1
         num(i) = 1
         While c <= 15
